@@ -1,0 +1,73 @@
+Module modLanguage
+    ''' <summary>
+    ''' intLang 0 gives English and 1 gives German. Any other value, including 2, leaves the form
+    ''' unchanged.
+    ''' </summary>
+    Public Sub setLanguage(ByVal intLang As Integer)
+        Select Case intLang
+            Case 0
+                'English
+                frmMaster.Text = "MUSTER MESSTECHNIK GMBH"
+                ' The list is cleared first so that switching language repeatedly does not stack
+                ' duplicate entries. English stays at index 0 and German at index 1, the same
+                ' order as the Case values.
+                frmMaster.ComboParaLanguage.Items.Clear()
+                frmMaster.ComboParaLanguage.Items.Add("Englisch / English")
+                frmMaster.ComboParaLanguage.Items.Add("German / Deutsch")
+            Case 1
+                'Deutsch
+                frmMaster.Text = "MUSTER MESSTECHNIK GMBH"
+                frmMaster.TabPage1.Text = "Einstellung / Parameter"
+                ' An empty caption shows the group frame without a title.
+                frmMaster.GrpPara.Text = ""
+                frmMaster.GrpParaSettingGeneral.Text = "Allgemeine Geräteeinstellungen"
+                frmMaster.LblParaInterval.Text = "Auswahl Messintervall"
+                frmMaster.LblParaIntervalUnit.Text = "Sek."
+                frmMaster.GrpParaAdjust.Text = "Sensor-Korrektur"
+                frmMaster.LblParaAdjust1.Text = "Sensor Korrektur 1 - Heizung IST:"
+                frmMaster.LblParaAdjust2.Text = "Sensor Korrektur 1 - Probe IST:"
+                ' Chr(176) is the degree sign under the Windows Western code page, so the label
+                ' reads "°C".
+                frmMaster.Lbl133.Text = Chr(176) & "C"
+                frmMaster.Lbl134.Text = Chr(176) & "C"
+                frmMaster.GrpParaSettingMeasure.Text = "Einstellung"
+                ' Each line-break pair splits this long explanation over several label lines.
+                frmMaster.LblParaStopp1.Text = "Der Messvorgang wird bei sinkenderTemperatur automatisch beendet. hier kann" & vbLf & vbCr & "die Differenz- Temperatur von Tmax bis zum Stopp eingegeben werden, z.B. 5" & Chr(176) & "C"
+                frmMaster.LblParaStopp1Unit.Text = Chr(176) & "C"
+                frmMaster.LblParaStopp2.Text = "oder"
+                frmMaster.LblParaStopp3.Text = "in Minuten nach Gel Zeit:"
+                frmMaster.LblParaStopp3Unit.Text = "min."
+                frmMaster.LblParaLanguage.Text = "Auswahl der Sprache (D/E)"
+                ' Same index order as in the English branch, so the selected index keeps its
+                ' meaning after switching.
+                frmMaster.ComboParaLanguage.Items.Clear()
+                frmMaster.ComboParaLanguage.Items.Add("English / Englisch")
+                frmMaster.ComboParaLanguage.Items.Add("Deutsch / German")
+                frmMaster.GrpParaFileSetting.Text = "Dateiablage"
+                frmMaster.Lbl151.Text = "Die gemessenen / berechneten Daten werden für jede Messung in" & vbLf & vbCr & "der Protokolldatei gespeichert. Diese kann z.B. mit Excel eingesehen" & vbLf & vbCr & "und gedruckt werden. Der Dateiname für diese Protokolldatei muss" & vbLf & vbCr & "hier angegeben werden."
+                frmMaster.LblParaFilePath.Text = "Messdaten-Ordner:"
+                frmMaster.LblParaFileNr.Text = "Fortlaufende Test-Nr.:"
+
+                frmMaster.TabPage2.Text = "Datenerfassung Kanal 1-3"
+                frmMaster.GrpCh1oTempHeat.Text = ""
+
+                frmMaster.TabPage3.Text = "Kanal 1"
+                frmMaster.GrpCh1.Text = "Kanal 1"
+                frmMaster.TabPage4.Text = "Kanal 2"
+                frmMaster.GrpCh3.Text = "Kanal 2"
+                frmMaster.TabPage5.Text = "Kanal 3"
+                frmMaster.GrpCh3TempHeat.Text = "Kanal 3"
+
+                frmMaster.TabPage6.Text = "Alle Messungen"
+                frmMaster.GroupBox6.Text = "Alle Messungen"
+
+                frmMaster.TabPage7.Text = "Protokoll-Daten"
+                frmMaster.GrpProtokoll.Text = "Messprotokoll"
+
+                frmMaster.TabPage8.Text = "Entwicklungstests"
+                frmMaster.GroupBox8.Text = "Entwicklungstests"
+
+            Case 2
+        End Select
+    End Sub
+End Module
