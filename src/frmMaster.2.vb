@@ -16,7 +16,7 @@ Partial Class frmMaster
     ''' are left as they are. measureMode then runs once if any channel is in state 3, including one
     ''' that was already in state 3. boolStart is cleared first.
     ''' </summary>
-    Private Sub frmMaster_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMaster_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         boolStart = False
         If intMeasureStateCh1 > 0 And intMeasureStateCh1 < 3 Then
             intMeasureStateCh1 = 3
@@ -30,7 +30,7 @@ Partial Class frmMaster
         If intMeasureStateCh1 = 3 Or intMeasureStateCh2 = 3 Or intMeasureStateCh3 = 3 Then measureMode()
     End Sub
 
-    Private Sub frmMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         boolCheckPath = True
 
         'Initialize the measurement channels

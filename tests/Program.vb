@@ -1,0 +1,120 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+Imports WindowsApplication_PST
+
+''' <summary>
+''' Runs the program's code for the tests: on one thread, so that every test sees the same default
+''' frmMaster, with the device stand-in of stubs/ on the serial line.
+''' </summary>
+Public Module Program
+
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private ReadOnly UiThread As Thread = startUiThread()
+    Private ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
+    Private deviceChannels As String = ""
+
+    Public ReadOnly DataDir As String = Path.Combine(Path.GetTempPath(), "gel-tests-data")
+    Public ReadOnly IniPath As String = Application.StartupPath & "/ValdeNia.ini"
+
+    Private Function startUiThread() As Thread
+        Dim t As New Thread(Sub()
+                                For Each job As Action In Work.GetConsumingEnumerable()
+                                    job()
+                                Next
+                            End Sub) With {.IsBackground = True}
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>The program's default frmMaster on its thread.</summary>
+    Public ReadOnly Property Master As frmMaster
+        Get
+            Return WindowsApplication_PST.My.MyProject.Forms.frmMaster
+        End Get
+    End Property
+
+    ''' <summary>Runs action on the program's thread and passes on what it throws.</summary>
+    Public Sub Ui(ByVal action As Action)
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            Work.Add(Sub()
+                         Try
+                             action()
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                         done.Set()
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>(Re)starts the device stand-in serving the given channels.</summary>
+    Public Sub Device(ByVal channels As String)
+        If channels = deviceChannels Then Return
+        Dim start As New ProcessStartInfo("bash", """" & Path.Combine(Stubs, "device.sh") & """ start " & channels) With {.UseShellExecute = False}
+        Using p As Process = Process.Start(start)
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New Exception("device stand-in did not start")
+        End Using
+        deviceChannels = channels
+    End Sub
+
+    ''' <summary>Sends the stand-in one command line, such as "ev2 1 on".</summary>
+    Public Sub Send(ByVal command As String)
+        File.AppendAllText(Path.Combine(Stubs, "bin", "in"), command & vbLf)
+        Thread.Sleep(200)
+    End Sub
+
+    ''' <summary>The shipped settings, changed by "section/key=value" entries.</summary>
+    Public Sub WriteIni(ParamArray changes() As String)
+        Dim lines As New List(Of String)(File.ReadAllLines(Path.Combine(Stubs, "..", "src", "ValdeNia.ini")))
+        For Each change As String In changes.Concat({"Tab-Settings/MeasurementDataDir=" & DataDir})
+            Dim section As String = "[" & change.Substring(0, change.IndexOf("/"c)) & "]"
+            Dim key As String = change.Substring(change.IndexOf("/"c) + 1, change.IndexOf("="c) - change.IndexOf("/"c))
+            Dim at As Integer = lines.IndexOf(section) + 1
+            While Not lines(at).StartsWith(key)
+                at += 1
+            End While
+            lines(at) = change.Substring(change.IndexOf("/"c) + 1)
+        Next
+        File.WriteAllLines(IniPath, lines)
+    End Sub
+
+    ''' <summary>
+    ''' A fresh start of the program, as its own start code makes it, with the device stand-in
+    ''' serving channels 1 to 3 and the settings of WriteIni. The measuring loop that the start
+    ''' enters ends after its first pass, as closing the window ends it. Runs on the program's
+    ''' thread.
+    ''' </summary>
+    Public Sub StartProgram(ParamArray changes() As String)
+        Device("1 2 3")
+        Directory.CreateDirectory(DataDir)
+        For Each log As String In Directory.GetFiles(DataDir)
+            File.Delete(log)
+        Next
+        WriteIni(changes)
+        WindowsApplication_PST.My.MyProject.Forms.frmMaster = Nothing
+        strPortName = ""
+        boolStart = False
+        Dim app As New WindowsApplication_PST.My.MyApplication()
+        app.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
+        Using stopLoop As New System.Windows.Forms.Timer With {.Interval = 50}
+            AddHandler stopLoop.Tick, Sub() boolStart = False
+            stopLoop.Start()
+            Master.Show()
+        End Using
+    End Sub
+
+    ''' <summary>Runs measureMode passes until the channel reaches state, at most 20.</summary>
+    Public Sub PassUntil(ByVal getState As Func(Of Integer), ByVal state As Integer)
+        For i As Integer = 1 To 20
+            measureMode()
+            If getState() = state Then Return
+        Next
+        Throw New Exception("state " & state & " not reached, still " & getState())
+    End Sub
+
+End Module
