@@ -54,9 +54,9 @@ Module modLanguage
                 frmMaster.TabPage3.Text = "Kanal 1"
                 frmMaster.GrpCh1.Text = "Kanal 1"
                 frmMaster.TabPage4.Text = "Kanal 2"
-                frmMaster.GrpCh3.Text = "Kanal 2"
+                frmMaster.GrpCh2.Text = "Kanal 2"
                 frmMaster.TabPage5.Text = "Kanal 3"
-                frmMaster.GrpCh3TempHeat.Text = "Kanal 3"
+                frmMaster.GrpCh3.Text = "Kanal 3"
 
                 frmMaster.TabPage6.Text = "Alle Messungen"
                 frmMaster.GroupBox6.Text = "Alle Messungen"

@@ -12,6 +12,7 @@ Public Module Program
     Private ReadOnly UiThread As Thread = startUiThread()
     Private ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
     Private deviceChannels As String = ""
+    Private commandPipe As StreamWriter
 
     Public ReadOnly DataDir As String = Path.Combine(Path.GetTempPath(), "gel-tests-data")
     Public ReadOnly IniPath As String = Application.StartupPath & "/ValdeNia.ini"
@@ -51,10 +52,13 @@ Public Module Program
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>(Re)starts the device stand-in serving the given channels.</summary>
-    Public Sub Device(ByVal channels As String)
-        If channels = deviceChannels Then Return
-        Dim start As New ProcessStartInfo("bash", """" & Path.Combine(Stubs, "device.sh") & """ start " & channels) With {.UseShellExecute = False}
+    ''' <summary>
+    ''' (Re)starts the device stand-in serving the given channels, or stops it for "". fresh
+    ''' restarts it with its start values even when it serves them already.
+    ''' </summary>
+    Public Sub Device(ByVal channels As String, Optional ByVal fresh As Boolean = False)
+        If channels = deviceChannels And Not fresh Then Return
+        Dim start As New ProcessStartInfo("bash", """" & Path.Combine(Stubs, "device.sh") & """ " & If(channels = "", "stop", "start " & channels)) With {.UseShellExecute = False}
         Using p As Process = Process.Start(start)
             p.WaitForExit()
             If p.ExitCode <> 0 Then Throw New Exception("device stand-in did not start")
@@ -62,9 +66,12 @@ Public Module Program
         deviceChannels = channels
     End Sub
 
-    ''' <summary>Sends the stand-in one command line, such as "ev2 1 on".</summary>
-    Public Sub Send(ByVal command As String)
-        File.AppendAllText(Path.Combine(Stubs, "bin", "in"), command & vbLf)
+    ''' <summary>Sends the stand-in command lines, such as "ev2 1 on".</summary>
+    Public Sub Send(ParamArray commands() As String)
+        If commandPipe Is Nothing Then
+            commandPipe = New StreamWriter(New FileStream(Path.Combine(Stubs, "bin", "in"), FileMode.Open, FileAccess.Write, FileShare.ReadWrite)) With {.AutoFlush = True, .NewLine = vbLf}
+        End If
+        commandPipe.WriteLine(String.Join(vbLf, commands))
         Thread.Sleep(200)
     End Sub
 
@@ -91,6 +98,7 @@ Public Module Program
     ''' </summary>
     Public Sub StartProgram(ParamArray changes() As String)
         Device("1 2 3")
+        Send("ev1 1 off", "ev1 2 off", "ev1 3 off", "ev2 1 off", "ev2 2 off", "ev2 3 off")
         Directory.CreateDirectory(DataDir)
         For Each log As String In Directory.GetFiles(DataDir)
             File.Delete(log)
@@ -107,6 +115,25 @@ Public Module Program
             Master.Show()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Answers each message box that opens while action runs with result, and returns their texts.
+    ''' </summary>
+    Public Function AnswerMessages(ByVal result As DialogResult, ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Using answer As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                            Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                            texts.Add(If(field Is Nothing, box.Text, CStr(field.GetValue(box))))
+                                            box.DialogResult = result
+                                        Next
+                                    End Sub
+            answer.Start()
+            action()
+        End Using
+        Return texts
+    End Function
 
     ''' <summary>Runs measureMode passes until the channel reaches state, at most 20.</summary>
     Public Sub PassUntil(ByVal getState As Func(Of Integer), ByVal state As Integer)
