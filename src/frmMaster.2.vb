@@ -120,6 +120,10 @@ Partial Class frmMaster
 
             measureStart()
 
+        Else
+            ' No channel answered: the check button lets the user try the port again.
+            BtnParaCheckInterface.Enabled = True
+            BtnParaCheckInterface.Visible = True
         End If
 
     End Sub

@@ -14,6 +14,8 @@ Public Module Program
     Private deviceChannels As String = ""
     Private commandPipe As StreamWriter
 
+    ''' <summary>Whether StartProgram starts with the device stand-in.</summary>
+    Public StartWithDevice As Boolean = True
     Public ReadOnly DataDir As String = Path.Combine(Path.GetTempPath(), "gel-tests-data")
     Public ReadOnly IniPath As String = Application.StartupPath & "/ValdeNia.ini"
 
@@ -92,13 +94,13 @@ Public Module Program
 
     ''' <summary>
     ''' A fresh start of the program, as its own start code makes it, with the device stand-in
-    ''' serving channels 1 to 3 and the settings of WriteIni. The measuring loop that the start
+    ''' serving channels 1 to 3 (unless StartWithDevice is off) and the settings of WriteIni. The measuring loop that the start
     ''' enters ends after its first pass, as closing the window ends it. Runs on the program's
     ''' thread.
     ''' </summary>
     Public Sub StartProgram(ParamArray changes() As String)
-        Device("1 2 3")
-        Send("ev1 1 off", "ev1 2 off", "ev1 3 off", "ev2 1 off", "ev2 2 off", "ev2 3 off")
+        Device(If(StartWithDevice, "1 2 3", ""))
+        If StartWithDevice Then Send("ev1 1 off", "ev1 2 off", "ev1 3 off", "ev2 1 off", "ev2 2 off", "ev2 3 off")
         Directory.CreateDirectory(DataDir)
         For Each log As String In Directory.GetFiles(DataDir)
             File.Delete(log)
@@ -134,6 +136,14 @@ Public Module Program
         End Using
         Return texts
     End Function
+
+    ''' <summary>
+    ''' Raises an event of a control as Windows Forms does, through its protected On method, such as
+    ''' "OnLeave", for controls that a test cannot focus or that the designer keeps hidden.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Control, ByVal onMethod As String)
+        target.GetType().GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>Runs measureMode passes until the channel reaches state, at most 20.</summary>
     Public Sub PassUntil(ByVal getState As Func(Of Integer), ByVal state As Integer)

@@ -25,4 +25,34 @@ Public Class StartTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CheckButtonStartsMeasuringOnceTheDeviceAnswers()
+        Ui(Sub()
+               StartWithDevice = False
+               StartProgram()
+               StartWithDevice = True
+               Assert.False(bolCh1 Or bolCh2 Or bolCh3)
+               Assert.True(Master.ComboCOM.Enabled)
+               Assert.True(Master.BtnParaCheckInterface.Visible)
+               Assert.Equal("No Connection / Offline", Master.TxtParaInterfaceState.Text)
+
+               Device("1 2 3")
+               Master.ComboCOM.Items.Add("/dev/ttyUSB0")
+               Master.ComboCOM.SelectedItem = "/dev/ttyUSB0"
+               Assert.Equal("/dev/ttyUSB0", strPortName)
+               Master.TxtParaInterval.SelectedIndex = 3
+               Assert.Equal(10, intMeasureIntervall)
+               intMeasureIntervall = 1
+               Using stopLoop As New System.Windows.Forms.Timer With {.Interval = 50}
+                   AddHandler stopLoop.Tick, Sub() boolStart = False
+                   stopLoop.Start()
+                   Master.BtnParaCheckInterface.PerformClick()
+               End Using
+               Assert.True(bolCh1 And bolCh2 And bolCh3)
+               Assert.False(Master.BtnParaCheckInterface.Visible)
+               Assert.False(Master.ComboCOM.Enabled)
+               Assert.Equal("Connected: /dev/ttyUSB0", Master.TxtParaInterfaceState.Text)
+           End Sub)
+    End Sub
+
 End Class
