@@ -107,8 +107,11 @@ Public Module Program
         Next
         WriteIni(changes)
         WindowsApplication_PST.My.MyProject.Forms.frmMaster = Nothing
+        ' The module values that a new process starts with.
         strPortName = ""
         boolStart = False
+        bolHideTab = True
+        intCountChannel = 1
         Dim app As New WindowsApplication_PST.My.MyApplication()
         app.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
         Using stopLoop As New System.Windows.Forms.Timer With {.Interval = 50}
