@@ -94,8 +94,8 @@ Public Module Program
 
     ''' <summary>
     ''' A fresh start of the program, as its own start code makes it, with the device stand-in
-    ''' serving channels 1 to 3 (unless StartWithDevice is off) and the settings of WriteIni. The measuring loop that the start
-    ''' enters ends after its first pass, as closing the window ends it. Runs on the program's
+    ''' serving channels 1 to 3 (unless StartWithDevice is off) and the settings of WriteIni. The
+    ''' measuring loop that the start enters ends after its first pass. Runs on the program's
     ''' thread.
     ''' </summary>
     Public Sub StartProgram(ParamArray changes() As String)
@@ -114,10 +114,18 @@ Public Module Program
         intCountChannel = 1
         Dim app As New WindowsApplication_PST.My.MyApplication()
         app.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
+        EndingTheMeasuringLoop(Sub() Master.Show())
+    End Sub
+
+    ''' <summary>
+    ''' Runs action, which enters measureStart, and ends that loop after its first pass by clearing
+    ''' boolStart, as closing the window does.
+    ''' </summary>
+    Public Sub EndingTheMeasuringLoop(ByVal action As Action)
         Using stopLoop As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler stopLoop.Tick, Sub() boolStart = False
             stopLoop.Start()
-            Master.Show()
+            action()
         End Using
     End Sub
 
@@ -146,15 +154,6 @@ Public Module Program
     ''' </summary>
     Public Sub Raise(ByVal target As Control, ByVal onMethod As String)
         target.GetType().GetMethod(onMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs measureMode passes until the channel reaches state, at most 20.</summary>
-    Public Sub PassUntil(ByVal getState As Func(Of Integer), ByVal state As Integer)
-        For i As Integer = 1 To 20
-            measureMode()
-            If getState() = state Then Return
-        Next
-        Throw New Exception("state " & state & " not reached, still " & getState())
     End Sub
 
 End Module

@@ -43,11 +43,7 @@ Public Class StartTests
                Master.TxtParaInterval.SelectedIndex = 3
                Assert.Equal(10, intMeasureIntervall)
                intMeasureIntervall = 1
-               Using stopLoop As New System.Windows.Forms.Timer With {.Interval = 50}
-                   AddHandler stopLoop.Tick, Sub() boolStart = False
-                   stopLoop.Start()
-                   Master.BtnParaCheckInterface.PerformClick()
-               End Using
+               EndingTheMeasuringLoop(Sub() Master.BtnParaCheckInterface.PerformClick())
                Assert.True(bolCh1 And bolCh2 And bolCh3)
                Assert.False(Master.BtnParaCheckInterface.Visible)
                Assert.False(Master.ComboCOM.Enabled)

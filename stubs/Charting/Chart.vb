@@ -267,6 +267,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             AddHandler ChartChanges.Changed, AddressOf Repaint
         End Sub
 
+        ''' <summary>The series' colour, or one of the palette when it has none.</summary>
+        Private Function ColourOf(ByVal s As Series) As Color
+            Return If(s.Color.IsEmpty, Palette(Series.IndexOf(s) Mod Palette.Length), s.Color)
+        End Function
+
         Private Sub Repaint()
             Invalidate()
         End Sub
@@ -342,7 +347,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             ' Each enabled series as a line through its points, in the order they were added.
             Dim labels As New List(Of KeyValuePair(Of PointF, String))
             For Each s As Series In shown
-                Dim colour As Color = If(s.Color.IsEmpty, Palette(Series.IndexOf(s) Mod Palette.Length), s.Color)
+                Dim colour As Color = ColourOf(s)
                 Dim points As PointF() = s.Points.Select(Function(p) toScreen(p.X, p.Y)).ToArray()
                 g.SetClip(plot)
                 Using pen As New Pen(colour, 2)
@@ -363,7 +368,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Dim legendFont As Font = If(Legends(0).Font, Me.Font)
                 Dim y As Single = plot.Top + 4
                 For Each s As Series In shown.Where(Function(item) item.LegendText <> "")
-                    Using pen As New Pen(If(s.Color.IsEmpty, Palette(Series.IndexOf(s) Mod Palette.Length), s.Color), 3)
+                    Using pen As New Pen(ColourOf(s), 3)
                         g.DrawLine(pen, plot.Left + 6, y + legendFont.Height / 2.0F, plot.Left + 24, y + legendFont.Height / 2.0F)
                     End Using
                     g.DrawString(s.LegendText, legendFont, Brushes.Black, plot.Left + 28, y)
