@@ -32,13 +32,14 @@ Module modInterface
     Private comPort As SerialPort
 
     ''' <summary>
-    ''' Looks for the controllers: on strPortName when one is chosen, else on each port in turn.
+    ''' Lists in ComboCOM the ports that have appeared since the last check, then looks for the
+    ''' controllers: on strPortName when one is chosen, else on each listed port in turn.
     ''' Sets bolCh1 to bolCh3 for the channels that answer and shows the result.
     ''' </summary>
     Public Function checkInterface() As Boolean
-        If frmMaster.ComboCOM.Items.Count = 0 Then
-            frmMaster.ComboCOM.Items.AddRange(SerialPort.GetPortNames())
-        End If
+        For Each strPort As String In SerialPort.GetPortNames()
+            If Not frmMaster.ComboCOM.Items.Contains(strPort) Then frmMaster.ComboCOM.Items.Add(strPort)
+        Next
 
         Dim strPorts As New List(Of String)
         If strPortName <> "" Then

@@ -36,10 +36,10 @@ Public Class StartTests
                Assert.True(Master.BtnParaCheckInterface.Visible)
                Assert.Equal("No Connection / Offline", Master.TxtParaInterfaceState.Text)
 
+               Assert.DoesNotContain("/dev/ttyUSB0", Master.ComboCOM.Items.Cast(Of String)())
+
+               ' The adapter is plugged in after the start; with no port chosen the check scans them.
                Device("1 2 3")
-               Master.ComboCOM.Items.Add("/dev/ttyUSB0")
-               Master.ComboCOM.SelectedItem = "/dev/ttyUSB0"
-               Assert.Equal("/dev/ttyUSB0", strPortName)
                Master.TxtParaInterval.SelectedIndex = 3
                Assert.Equal(10, intMeasureIntervall)
                intMeasureIntervall = 1
@@ -48,6 +48,8 @@ Public Class StartTests
                Assert.False(Master.BtnParaCheckInterface.Visible)
                Assert.False(Master.ComboCOM.Enabled)
                Assert.Equal("Connected: /dev/ttyUSB0", Master.TxtParaInterfaceState.Text)
+               Assert.Equal("/dev/ttyUSB0", Master.ComboCOM.SelectedItem)
+               Assert.Equal("/dev/ttyUSB0", strPortName)
            End Sub)
     End Sub
 
