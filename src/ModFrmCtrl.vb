@@ -24,7 +24,7 @@ Module modFrmCtrl
     Public intAxisXMaxCh1 As Integer = intAxisXMaxStart
     Public intAxisXMaxCh2 As Integer = intAxisXMaxStart
     Public intAxisXMaxCh3 As Integer = intAxisXMaxStart
-    Public intAxisXInterval As Integer = intAxisYMax
+    Public intAxisXInterval As Integer = 1
     Public dblOffSetTemp As Double = 21 'tOffSet Machine on Chart
 
     Public intAxisYMaxStart As Integer = 60
@@ -758,6 +758,8 @@ Module modFrmCtrl
             frmMaster.ChartLog.ChartAreas(0).AxisX.Interval = 50
             frmMaster.ChartLog.ChartAreas(0).AxisY.Maximum = 400
             frmMaster.ChartLog.ChartAreas(0).AxisY.Interval = 20
+            intAxisXMax = intAxisXMaxStart
+            intAxisYMax = intAxisYMaxStart
 
             For intI = 0 To intRow - 1
                 If frmMaster.DataGridView1.Rows(intI).Cells(0).Value = True Then
@@ -799,9 +801,8 @@ Module modFrmCtrl
 
                                 If intAxisXMax < (lngValueTime / 60 + 1) Then
                                     ' intAxisXMax is an Integer, so the Double result is rounded.
-                                    ' For example, 62.05 + 1 = 63.05 is stored as 63. The value is
-                                    ' not reset before this loop, so a larger maximum left by an
-                                    ' earlier chart or call is kept.
+                                    ' For example, 62.05 + 1 = 63.05 is stored as 63. The value
+                                    ' starts from intAxisXMaxStart on each call.
                                     intAxisXMax = lngValueTime / 60 + 1
                                 End If
 
@@ -846,6 +847,8 @@ Module modFrmCtrl
 
                     Catch except
 
+                        ' A file that fails part way leaves no points for the next file's series.
+                        frmMaster.ChartLog.Series(intResult).Points.Clear()
                         MsgBox(frmMaster.DataGridView1.Rows(intI).Cells(13).Value + ": could not be opened, please close all Log-Files")
 
                     End Try

@@ -78,11 +78,13 @@ Partial Class frmMaster
                 boolCheckPath = False
             Catch ex As Exception
                 MsgBox("The log file can not be written, please check the Measurement data directory " & TxtParaFilePath.Text)
-                FolderBrowserDialog1.ShowDialog()
-                TxtParaFilePath.Text = FolderBrowserDialog1.SelectedPath
-                ' The newly chosen folder is stored under Tab-Settings/MeasurementDataDir before
-                ' the retry, so it is kept for the next start.
-                clsAppIni.WertSchreiben("Tab-Settings", "MeasurementDataDir", TxtParaFilePath.Text)
+                If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+                    TxtParaFilePath.Text = FolderBrowserDialog1.SelectedPath
+                    ' The newly chosen folder is stored under Tab-Settings/MeasurementDataDir
+                    ' before the retry, so it is kept for the next start. A cancel keeps the
+                    ' folder and asks again.
+                    clsAppIni.WertSchreiben("Tab-Settings", "MeasurementDataDir", TxtParaFilePath.Text)
+                End If
             End Try
         End While
 
@@ -153,11 +155,12 @@ Partial Class frmMaster
     End Sub
 
     Private Sub Btn151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnParaDir.Click
-        FolderBrowserDialog1.ShowDialog()
-        TxtParaFilePath.Text = FolderBrowserDialog1.SelectedPath
-        ' The file list is rebuilt for the chosen folder. Unlike the check at load, this choice is
-        ' neither test-written nor stored in the ini file.
-        logFilesList()
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TxtParaFilePath.Text = FolderBrowserDialog1.SelectedPath
+            ' The file list is rebuilt for the chosen folder. Unlike the check at load, this choice
+            ' is neither test-written nor stored in the ini file. A cancel keeps the folder.
+            logFilesList()
+        End If
     End Sub
 
 End Class

@@ -69,9 +69,9 @@ Partial Public Class frmMaster
                 ' The entered temperature is sent as an integer in tenths of a degree. For
                 ' example, "85.5" becomes 855. CDbl follows the current culture's decimal
                 ' separator, and text it cannot parse lands in the Catch below.
-                Dim buf As Double = CDbl(TxtCh1SetHeatSV1.Text) * 10
-                ' Only 1 to 2500 tenths pass, which is 0.1 to 250.0 degrees. CInt then rounds any
-                ' fraction that remains after the scaling.
+                Dim buf As Double = Math.Round(CDbl(TxtCh1SetHeatSV1.Text) * 10)
+                ' Any fraction that remains after the scaling is rounded before the check, so
+                ' only 1 to 2500 tenths pass, which is 0.1 to 250.0 degrees.
                 If ((buf > 0) And (buf < 2501)) Then
                     setSV(1, CInt(buf))
                 Else
@@ -121,7 +121,7 @@ Partial Public Class frmMaster
             Try
                 ' Same scaling as channel 1: degrees times 10 gives tenths, so 120.0 is sent as
                 ' 1200.
-                Dim buf As Double = CDbl(TxtCh2SetHeatSV1.Text) * 10
+                Dim buf As Double = Math.Round(CDbl(TxtCh2SetHeatSV1.Text) * 10)
                 If ((buf > 0) And (buf < 2501)) Then
                     setSV(2, CInt(buf))
                 Else
@@ -168,7 +168,7 @@ Partial Public Class frmMaster
             Try
                 ' Same scaling as channel 1: degrees times 10 gives tenths, so 250.0 is sent as
                 ' 2500.
-                Dim buf As Double = CDbl(TxtCh3SetHeatSV1.Text) * 10
+                Dim buf As Double = Math.Round(CDbl(TxtCh3SetHeatSV1.Text) * 10)
                 If ((buf > 0) And (buf < 2501)) Then
                     setSV(3, CInt(buf))
                 Else
@@ -220,19 +220,31 @@ Partial Public Class frmMaster
     Private Sub btnSV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSV.Click
         ' This sends TxtValue as a raw integer, with no times-10 scaling and no range check,
         ' always to channel 1.
-        MsgBox("Returnwert Heizung SV: " & setSV(1, CInt(TxtValue.Text)))
+        Try
+            MsgBox("Returnwert Heizung SV: " & setSV(1, CInt(TxtValue.Text)))
+        Catch ex As Exception
+            MsgBox("please enter a number")
+        End Try
     End Sub
 
     Private Sub btnCorr1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCorr1.Click
         ' This always writes sensor correction 1 of channel 1, using the raw integer from
         ' TxtValue.
-        MsgBox("Returnwert Sensor Korrektur 1: " & setSensCorr1(1, CInt(TxtValue.Text)))
+        Try
+            MsgBox("Returnwert Sensor Korrektur 1: " & setSensCorr1(1, CInt(TxtValue.Text)))
+        Catch ex As Exception
+            MsgBox("please enter a number")
+        End Try
     End Sub
 
     Private Sub btnCorr2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCorr2.Click
         ' This always writes sensor correction 2 of channel 1, using the raw integer from
         ' TxtValue.
-        MsgBox("Returnwert Sensor Korrektur 2: " & setSensCorr2(1, CInt(TxtValue.Text)))
+        Try
+            MsgBox("Returnwert Sensor Korrektur 2: " & setSensCorr2(1, CInt(TxtValue.Text)))
+        Catch ex As Exception
+            MsgBox("please enter a number")
+        End Try
     End Sub
 
     Private Sub btnPV1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPV1.Click
@@ -267,12 +279,20 @@ Partial Public Class frmMaster
     Private Sub btnMeasuringPt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeasuringPt.Click
         ' The point is placed on both the channel 1 chart and its overview chart, using the value
         ' from TxtValueHeat.
-        setMeasuringPt(ChartCh1, ChartCh1o, 1, CDbl(TxtValueHeat.Text))
+        Try
+            setMeasuringPt(ChartCh1, ChartCh1o, 1, CDbl(TxtValueHeat.Text))
+        Catch ex As Exception
+            MsgBox("please enter a number")
+        End Try
     End Sub
 
     Private Sub btnGelPt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGelPt.Click
         ' The gel-point line goes onto both channel 1 charts, at the value from TxtValueHeat.
-        setGelPtLine(ChartCh1, ChartCh1o, 1, CDbl(TxtValueHeat.Text))
+        Try
+            setGelPtLine(ChartCh1, ChartCh1o, 1, CDbl(TxtValueHeat.Text))
+        Catch ex As Exception
+            MsgBox("please enter a number")
+        End Try
     End Sub
 
 End Class

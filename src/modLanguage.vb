@@ -14,6 +14,36 @@ Module modLanguage
                 frmMaster.ComboParaLanguage.Items.Clear()
                 frmMaster.ComboParaLanguage.Items.Add("Englisch / English")
                 frmMaster.ComboParaLanguage.Items.Add("German / Deutsch")
+                ' The captions that the German branch changes get their English texts back.
+                frmMaster.TabPage1.Text = "Settings / Parameters"
+                frmMaster.GrpParaSettingGeneral.Text = "General Device Settings"
+                frmMaster.LblParaInterval.Text = "Measuring interval"
+                frmMaster.LblParaIntervalUnit.Text = "Sec."
+                frmMaster.GrpParaAdjust.Text = "Sensor correction Ch1"
+                frmMaster.LblParaAdjust1.Text = "Sensor correction 1 - heating:"
+                frmMaster.LblParaAdjust2.Text = "Sensor correction 2 - probe:"
+                frmMaster.GrpParaSettingMeasure.Text = "Settings"
+                frmMaster.LblParaStopp1.Text = "The measuring process is automatically completed with decreasing " & vbCrLf & "from the Probe temperature. Specify the difference of temperature " & vbCrLf & "Tmax to stop measuring."
+                frmMaster.LblParaStopp2.Text = "Or"
+                frmMaster.LblParaStopp3.Text = "In minutes after Gel-Time"
+                frmMaster.LblParaStopp3Unit.Text = "Min."
+                frmMaster.LblParaLanguage.Text = "Language"
+                frmMaster.GrpParaFileSetting.Text = "Log File Locations"
+                frmMaster.Lbl151.Text = "The measured / computed data for each measurement will" & vbCrLf & "be saved in the log file. For example, this File can view with Excel" & vbCrLf & "and print."
+                frmMaster.LblParaFilePath.Text = "Measurement data directory:"
+                frmMaster.LblParaFileNr.Text = "Ongoing test number"
+                frmMaster.TabPage2.Text = "Overview Channel 1 - 3"
+                frmMaster.GrpCh1oTempHeat.Text = "Probe Temperature / Heating"
+                frmMaster.TabPage3.Text = "Channel 1"
+                frmMaster.GrpCh1.Text = "Channel 1"
+                frmMaster.TabPage4.Text = "Channel 2"
+                frmMaster.GrpCh2.Text = "Channel 2"
+                frmMaster.TabPage5.Text = "Channel 3"
+                frmMaster.GrpCh3.Text = "Channel 3"
+                frmMaster.TabPage6.Text = "Selected Measurements"
+                frmMaster.GroupBox6.Text = "All Measurements"
+                frmMaster.TabPage7.Text = "Log Data"
+                frmMaster.GrpProtokoll.Text = "Log Data"
             Case 1
                 'Deutsch
                 frmMaster.Text = "MUSTER MESSTECHNIK GMBH"
@@ -25,14 +55,14 @@ Module modLanguage
                 frmMaster.LblParaIntervalUnit.Text = "Sek."
                 frmMaster.GrpParaAdjust.Text = "Sensor-Korrektur"
                 frmMaster.LblParaAdjust1.Text = "Sensor Korrektur 1 - Heizung IST:"
-                frmMaster.LblParaAdjust2.Text = "Sensor Korrektur 1 - Probe IST:"
+                frmMaster.LblParaAdjust2.Text = "Sensor Korrektur 2 - Probe IST:"
                 ' Chr(176) is the degree sign under the Windows Western code page, so the label
                 ' reads "°C".
                 frmMaster.Lbl133.Text = Chr(176) & "C"
                 frmMaster.Lbl134.Text = Chr(176) & "C"
                 frmMaster.GrpParaSettingMeasure.Text = "Einstellung"
                 ' Each line-break pair splits this long explanation over several label lines.
-                frmMaster.LblParaStopp1.Text = "Der Messvorgang wird bei sinkenderTemperatur automatisch beendet. hier kann" & vbLf & vbCr & "die Differenz- Temperatur von Tmax bis zum Stopp eingegeben werden, z.B. 5" & Chr(176) & "C"
+                frmMaster.LblParaStopp1.Text = "Der Messvorgang wird bei sinkenderTemperatur automatisch beendet. hier kann" & vbCrLf & "die Differenz- Temperatur von Tmax bis zum Stopp eingegeben werden, z.B. 5" & Chr(176) & "C"
                 frmMaster.LblParaStopp1Unit.Text = Chr(176) & "C"
                 frmMaster.LblParaStopp2.Text = "oder"
                 frmMaster.LblParaStopp3.Text = "in Minuten nach Gel Zeit:"
@@ -44,7 +74,7 @@ Module modLanguage
                 frmMaster.ComboParaLanguage.Items.Add("English / Englisch")
                 frmMaster.ComboParaLanguage.Items.Add("Deutsch / German")
                 frmMaster.GrpParaFileSetting.Text = "Dateiablage"
-                frmMaster.Lbl151.Text = "Die gemessenen / berechneten Daten werden für jede Messung in" & vbLf & vbCr & "der Protokolldatei gespeichert. Diese kann z.B. mit Excel eingesehen" & vbLf & vbCr & "und gedruckt werden. Der Dateiname für diese Protokolldatei muss" & vbLf & vbCr & "hier angegeben werden."
+                frmMaster.Lbl151.Text = "Die gemessenen / berechneten Daten werden für jede Messung in" & vbCrLf & "der Protokolldatei gespeichert. Diese kann z.B. mit Excel eingesehen" & vbCrLf & "und gedruckt werden. Der Dateiname für diese Protokolldatei muss" & vbCrLf & "hier angegeben werden."
                 frmMaster.LblParaFilePath.Text = "Messdaten-Ordner:"
                 frmMaster.LblParaFileNr.Text = "Fortlaufende Test-Nr.:"
 

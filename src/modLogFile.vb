@@ -22,15 +22,16 @@ Module modLogFile
         End If
     End Sub
 
-    Public Sub readTextFromFile(ByVal strPath As String)
+    Public Function readTextFromFile(ByVal strPath As String) As String
         Dim strRead As String = ""
 
         ' Open the file to read from.
         Using sr As StreamReader = File.OpenText(strPath)
             ' Peek returns -1 at end of file, which ends the loop.
             Do While sr.Peek() >= 0
-                strRead = strRead & sr.ReadLine() & vbLf & vbCr
+                strRead = strRead & sr.ReadLine() & vbCrLf
             Loop
         End Using
-    End Sub
+        Return strRead
+    End Function
 End Module

@@ -879,16 +879,16 @@ Module modMeasureLogic
 
                 'Stop Messung in Follow-Up
                 'Folgezeit Erreicht
-                If lngGelTimeCh1 > 0 And lngmeasureSecCh1 > lngGelTimeCh1 + (CDbl(frmMaster.TxtParaStopp2.Text) * 60) Then
+                If lngGelTimeCh1 > 0 And IsNumeric(frmMaster.TxtParaStopp2.Text) AndAlso lngmeasureSecCh1 > lngGelTimeCh1 + (CDbl(frmMaster.TxtParaStopp2.Text) * 60) Then
                     ' Time stop: fires once the measure time is more than TxtParaStopp2 minutes
                     ' past the gel point. For example, with the gel point at 600 s and a setting
                     ' of 5, it stops once the time passes 900 s. A gel time of 0 never triggers
-                    ' it. CDbl throws if the text is not a number.
+                    ' it, nor does a text that is not a number, such as a field being edited.
                     intMeasureStateCh1 = 3
                 End If
 
                 'Temp Erreichet
-                If frmMaster.CheckCh1Temp.Checked = True And dblProdTempCh1 <= 400 And dblTmaxCh1 > (dblProdTempCh1 + CDbl(frmMaster.TxtParaStopp1.Text)) Then
+                If frmMaster.CheckCh1Temp.Checked = True And dblProdTempCh1 <= 400 And IsNumeric(frmMaster.TxtParaStopp1.Text) AndAlso dblTmaxCh1 > (dblProdTempCh1 + CDbl(frmMaster.TxtParaStopp1.Text)) Then
                     ' Temperature stop: fires when Tmax lies more than TxtParaStopp1 above the
                     ' current reading. For example, Tmax 180 with a setting of 10 stops once the
                     ' product falls below 170. It applies only with product temperature enabled.
@@ -1267,12 +1267,12 @@ Module modMeasureLogic
 
                 'Stop Messung in Follow-Up
                 'Folgezeit Erreicht
-                If lngGelTimeCh2 > 0 And lngmeasureSecCh2 > lngGelTimeCh2 + (CDbl(frmMaster.TxtParaStopp2.Text) * 60) Then
+                If lngGelTimeCh2 > 0 And IsNumeric(frmMaster.TxtParaStopp2.Text) AndAlso lngmeasureSecCh2 > lngGelTimeCh2 + (CDbl(frmMaster.TxtParaStopp2.Text) * 60) Then
                     intMeasureStateCh2 = 3
                 End If
 
                 'Temp Erreichet
-                If frmMaster.CheckCh2Temp.Checked = True And dblProdTempCh2 <= 400 And dblTmaxCh2 > (dblProdTempCh2 + CDbl(frmMaster.TxtParaStopp1.Text)) Then
+                If frmMaster.CheckCh2Temp.Checked = True And dblProdTempCh2 <= 400 And IsNumeric(frmMaster.TxtParaStopp1.Text) AndAlso dblTmaxCh2 > (dblProdTempCh2 + CDbl(frmMaster.TxtParaStopp1.Text)) Then
                     intMeasureStateCh2 = 3
                 End If
 
@@ -1624,12 +1624,12 @@ Module modMeasureLogic
 
                 'Stop Messung in Follow-Up
                 'Folgezeit Erreicht
-                If lngGelTimeCh3 > 0 And lngmeasureSecCh3 > lngGelTimeCh3 + (CDbl(frmMaster.TxtParaStopp2.Text) * 60) Then
+                If lngGelTimeCh3 > 0 And IsNumeric(frmMaster.TxtParaStopp2.Text) AndAlso lngmeasureSecCh3 > lngGelTimeCh3 + (CDbl(frmMaster.TxtParaStopp2.Text) * 60) Then
                     intMeasureStateCh3 = 3
                 End If
 
                 'Temp Erreichet
-                If frmMaster.CheckCh3Temp.Checked = True And dblProdTempCh3 <= 400 And dblTmaxCh3 > (dblProdTempCh3 + CDbl(frmMaster.TxtParaStopp1.Text)) Then
+                If frmMaster.CheckCh3Temp.Checked = True And dblProdTempCh3 <= 400 And IsNumeric(frmMaster.TxtParaStopp1.Text) AndAlso dblTmaxCh3 > (dblProdTempCh3 + CDbl(frmMaster.TxtParaStopp1.Text)) Then
                     intMeasureStateCh3 = 3
                 End If
 

@@ -20,6 +20,9 @@ Public Class DevelopmentTests
                Master.TxtValue.Text = "4"
                Assert.Equal("Returnwert Sensor Korrektur 2: 4", click(Master.btnCorr2))
                Assert.Equal("IST Sensor Korrektur 2: 4", click(Master.btnCorr2val))
+               Master.TxtValue.Text = ""
+               Assert.Equal("please enter a number", click(Master.btnSV))
+               Assert.Equal("IST SollWert SV: 700", click(Master.btnSVval))
                Assert.Equal("Ist-Wert Probe PV2: 337", click(Master.btnPV2))
                Assert.StartsWith("Ist-Wert Heizung PV2: ", click(Master.btnPV1))
                Assert.Equal("Status Alarm Heiz. EV1: ON", click(Master.btnEV1))
@@ -34,6 +37,9 @@ Public Class DevelopmentTests
                Assert.Equal(2, Master.ChartCh1.Series(0).Points.Count)
                Assert.Equal(2, Master.ChartCh1o.Series(0).Points.Count)
                Assert.Equal(2, Master.ChartCh1.Series(1).Points.Count)
+               Master.TxtValueHeat.Text = "abc"
+               Assert.Equal("please enter a number", click(Master.btnMeasuringPt))
+               Assert.Equal(2, Master.ChartCh1.Series(0).Points.Count)
            End Sub)
     End Sub
 

@@ -18,6 +18,8 @@ Public Class LanguageTests
                setLanguage(0)
                Assert.Equal("MUSTER MESSTECHNIK GMBH", Master.Text)
                Assert.Equal({"Englisch / English", "German / Deutsch"}, Master.ComboParaLanguage.Items.Cast(Of String)())
+               Assert.Equal("Settings / Parameters", Master.TabPage1.Text)
+               Assert.Equal("Channel 3", Master.GrpCh3.Text)
            End Sub)
     End Sub
 

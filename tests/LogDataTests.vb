@@ -26,6 +26,12 @@ Public Class LogDataTests
                             Row("Resin A").Cells.Cast(Of DataGridViewCell)().Skip(1).Take(12).Select(Function(c) CStr(c.Value)))
                Assert.Equal("- - - -", Row("Short").Cells(2).Value)
                Assert.Equal("- - - -", Row("Short").Cells(12).Value)
+
+               ' A cancelled folder choice keeps the folder and its list.
+               Master.TabControl1.SelectedTab = Master.TabPage1
+               AnswerMessages(DialogResult.Cancel, Sub() Master.BtnParaDir.PerformClick())
+               Assert.Equal(DataDir, Master.TxtParaFilePath.Text)
+               Assert.Equal(2, Master.DataGridView1.Rows.Count)
            End Sub)
     End Sub
 

@@ -39,6 +39,14 @@ Public Class MeasurementTests
                Assert.Equal(2, Master.ChartCh1o.Series(1).Points.Count)
                Assert.Equal("00:01:00  55°C", Master.ChartCh1.Series(1).Points(1).Label)
 
+               ' A stop field being edited neither stops the follow-up nor breaks the pass.
+               Master.TxtParaStopp1.Text = ""
+               Master.TxtParaStopp2.Text = ""
+               measureMode()
+               Assert.Equal(2, intMeasureStateCh1)
+               Master.TxtParaStopp1.Text = "50"
+               Master.TxtParaStopp2.Text = "2"
+
                ' The follow-up ends Stopp-Delay minutes after the gel point.
                startDateCh1 = startDateCh1.AddSeconds(-60)
                measureMode()
