@@ -1,6 +1,3 @@
-Imports System.IO.Ports
-Imports System.Runtime.InteropServices
-
 Partial Class frmMaster
     Inherits System.Windows.Forms.Form
 
@@ -142,7 +139,7 @@ Partial Class frmMaster
         strPortName = ComboCOM.SelectedItem
     End Sub
 
-    Private Sub ComboBox141_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboParaLanguage.DropDownClosed
+    Private Sub ComboParaLanguage_DropDownClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboParaLanguage.DropDownClosed
         ' Only indices 0 and 1 change the language. Any other index leaves it unchanged.
         If ComboParaLanguage.SelectedIndex = 0 Then
             setLanguage(0)
@@ -154,7 +151,7 @@ Partial Class frmMaster
 
     End Sub
 
-    Private Sub Btn151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnParaDir.Click
+    Private Sub BtnParaDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnParaDir.Click
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
             TxtParaFilePath.Text = FolderBrowserDialog1.SelectedPath
             ' The file list is rebuilt for the chosen folder. Unlike the check at load, this choice

@@ -1,6 +1,3 @@
-Imports WindowsApplication_PST.modInterface
-Imports WindowsApplication_PST.modFrmCtrl
-Imports WindowsApplication_PST.modMeasureLogic
 Partial Public Class frmMaster
     Inherits System.Windows.Forms.Form
 
@@ -30,9 +27,9 @@ Partial Public Class frmMaster
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles BtnParaBreak and aborts all three channels at once.
+    ''' Aborts all three channels at once.
     ''' </summary>
-    Private Sub BtnCh1Break_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnParaBreak.Click
+    Private Sub BtnParaBreak_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnParaBreak.Click
         ' Confirmation is only asked while some channel is started. Otherwise the abort flags are
         ' raised without asking. The handler only sets flags; stopping is left to whatever reads
         ' them.
@@ -52,12 +49,12 @@ Partial Public Class frmMaster
     ''' <summary>
     ''' The temperature and heating checkboxes both run the same channel 1 field logic.
     ''' </summary>
-    Private Sub CheckBox331_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckCh1Temp.CheckedChanged
+    Private Sub CheckCh1Temp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckCh1Temp.CheckedChanged
         'Channel Aktivieren oder Deaktivieren
         measuringFieldsLogic(1)
     End Sub
 
-    Private Sub CheckBox332_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckCh1Heat.CheckedChanged
+    Private Sub CheckCh1Heat_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckCh1Heat.CheckedChanged
         'Channel Aktivieren oder Deaktivieren
         measuringFieldsLogic(1)
     End Sub
