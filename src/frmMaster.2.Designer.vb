@@ -12,21 +12,21 @@ Partial Class frmMaster
         Dim Series4 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim ChartArea3 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
         '
-        'Lbl134
+        'LblParaAdjust2Unit
         '
-        Lbl134.Size = New System.Drawing.Size(18, 13)
-        Lbl134.TabIndex = 9
-        Lbl134.Text = "'C"
+        LblParaAdjust2Unit.Size = New System.Drawing.Size(18, 13)
+        LblParaAdjust2Unit.TabIndex = 9
+        LblParaAdjust2Unit.Text = "'C"
         '
-        'Lbl133
+        'LblParaAdjust1Unit
         '
-        Lbl133.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Lbl133.AutoSize = True
-        Lbl133.Location = New System.Drawing.Point(311, 20)
-        Lbl133.Name = "Lbl133"
-        Lbl133.Size = New System.Drawing.Size(18, 13)
-        Lbl133.TabIndex = 8
-        Lbl133.Text = "'C"
+        LblParaAdjust1Unit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        LblParaAdjust1Unit.AutoSize = True
+        LblParaAdjust1Unit.Location = New System.Drawing.Point(311, 20)
+        LblParaAdjust1Unit.Name = "LblParaAdjust1Unit"
+        LblParaAdjust1Unit.Size = New System.Drawing.Size(18, 13)
+        LblParaAdjust1Unit.TabIndex = 8
+        LblParaAdjust1Unit.Text = "'C"
         '
         'TxtParaAdjust2
         '

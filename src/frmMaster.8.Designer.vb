@@ -1,7 +1,7 @@
 Partial Class frmMaster
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Lbl133 As System.Windows.Forms.Label
+    Friend WithEvents LblParaAdjust1Unit As System.Windows.Forms.Label
     Friend WithEvents LblParaStopp3 As System.Windows.Forms.Label
     Friend WithEvents TxtCh1SetHeatSV1 As System.Windows.Forms.TextBox
     Friend WithEvents BtnCh1SetHeatSV1 As System.Windows.Forms.Button

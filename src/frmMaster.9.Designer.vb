@@ -17,15 +17,15 @@ Partial Class frmMaster
     Friend WithEvents LblCh3GetHeatSV1 As System.Windows.Forms.Label
     Friend WithEvents TxtCh3GetHeatSV1 As System.Windows.Forms.TextBox
     Friend WithEvents GrpParaAdjustCh3 As System.Windows.Forms.GroupBox
-    Friend WithEvents Lbl138 As System.Windows.Forms.Label
-    Friend WithEvents Lbl137 As System.Windows.Forms.Label
+    Friend WithEvents LblParaAdjust2Ch3Unit As System.Windows.Forms.Label
+    Friend WithEvents LblParaAdjust1Ch3Unit As System.Windows.Forms.Label
     Friend WithEvents TxtParaAdjust2Ch3 As System.Windows.Forms.TextBox
     Friend WithEvents LblParaAdjust2Ch3 As System.Windows.Forms.Label
     Friend WithEvents TxtParaAdjust1Ch3 As System.Windows.Forms.TextBox
     Friend WithEvents LblParaAdjust1Ch3 As System.Windows.Forms.Label
     Friend WithEvents GrpParaAdjustCh2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Lbl136 As System.Windows.Forms.Label
-    Friend WithEvents Lbl135 As System.Windows.Forms.Label
+    Friend WithEvents LblParaAdjust2Ch2Unit As System.Windows.Forms.Label
+    Friend WithEvents LblParaAdjust1Ch2Unit As System.Windows.Forms.Label
     Friend WithEvents TxtParaAdjust2Ch2 As System.Windows.Forms.TextBox
     Friend WithEvents LblParaAdjust2Ch2 As System.Windows.Forms.Label
     Friend WithEvents TxtParaAdjust1Ch2 As System.Windows.Forms.TextBox

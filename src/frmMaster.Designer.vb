@@ -12,15 +12,15 @@ Partial Class frmMaster
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.GrpParaSettingGeneral = New System.Windows.Forms.GroupBox()
         Me.GrpParaAdjustCh3 = New System.Windows.Forms.GroupBox()
-        Me.Lbl138 = New System.Windows.Forms.Label()
-        Me.Lbl137 = New System.Windows.Forms.Label()
+        Me.LblParaAdjust2Ch3Unit = New System.Windows.Forms.Label()
+        Me.LblParaAdjust1Ch3Unit = New System.Windows.Forms.Label()
         Me.TxtParaAdjust2Ch3 = New System.Windows.Forms.TextBox()
         Me.LblParaAdjust2Ch3 = New System.Windows.Forms.Label()
         Me.TxtParaAdjust1Ch3 = New System.Windows.Forms.TextBox()
         Me.LblParaAdjust1Ch3 = New System.Windows.Forms.Label()
         Me.GrpParaAdjustCh2 = New System.Windows.Forms.GroupBox()
-        Me.Lbl136 = New System.Windows.Forms.Label()
-        Me.Lbl135 = New System.Windows.Forms.Label()
+        Me.LblParaAdjust2Ch2Unit = New System.Windows.Forms.Label()
+        Me.LblParaAdjust1Ch2Unit = New System.Windows.Forms.Label()
         Me.TxtParaAdjust2Ch2 = New System.Windows.Forms.TextBox()
         Me.LblParaAdjust2Ch2 = New System.Windows.Forms.Label()
         Me.TxtParaAdjust1Ch2 = New System.Windows.Forms.TextBox()
@@ -31,7 +31,7 @@ Partial Class frmMaster
         Me.LblParaFilePath = New System.Windows.Forms.Label()
         Me.BtnParaDir = New System.Windows.Forms.Button()
         Me.TxtParaFilePath = New System.Windows.Forms.TextBox()
-        Me.Lbl151 = New System.Windows.Forms.Label()
+        Me.LblParaFileInfo = New System.Windows.Forms.Label()
         Me.GrpParaSettingMeasure = New System.Windows.Forms.GroupBox()
         Me.LblParaInterface = New System.Windows.Forms.Label()
         Me.LblParaStopp3 = New System.Windows.Forms.Label()
@@ -48,8 +48,8 @@ Partial Class frmMaster
         Me.LblParaStopp2 = New System.Windows.Forms.Label()
         Me.LblParaStopp1 = New System.Windows.Forms.Label()
         Me.GrpParaAdjust = New System.Windows.Forms.GroupBox()
-        Me.Lbl134 = New System.Windows.Forms.Label()
-        Me.Lbl133 = New System.Windows.Forms.Label()
+        Me.LblParaAdjust2Unit = New System.Windows.Forms.Label()
+        Me.LblParaAdjust1Unit = New System.Windows.Forms.Label()
         Me.TxtParaAdjust2 = New System.Windows.Forms.TextBox()
         Me.LblParaAdjust2 = New System.Windows.Forms.Label()
         Me.TxtParaAdjust1 = New System.Windows.Forms.TextBox()
@@ -489,8 +489,8 @@ Partial Class frmMaster
         '
         'GrpParaAdjustCh3
         '
-        Me.GrpParaAdjustCh3.Controls.Add(Me.Lbl138)
-        Me.GrpParaAdjustCh3.Controls.Add(Me.Lbl137)
+        Me.GrpParaAdjustCh3.Controls.Add(Me.LblParaAdjust2Ch3Unit)
+        Me.GrpParaAdjustCh3.Controls.Add(Me.LblParaAdjust1Ch3Unit)
         Me.GrpParaAdjustCh3.Controls.Add(Me.TxtParaAdjust2Ch3)
         Me.GrpParaAdjustCh3.Controls.Add(Me.LblParaAdjust2Ch3)
         Me.GrpParaAdjustCh3.Controls.Add(Me.TxtParaAdjust1Ch3)
@@ -502,25 +502,25 @@ Partial Class frmMaster
         Me.GrpParaAdjustCh3.TabStop = False
         Me.GrpParaAdjustCh3.Text = "Sensor correction Ch3"
         '
-        'Lbl138
+        'LblParaAdjust2Ch3Unit
         '
-        Me.Lbl138.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Lbl138.AutoSize = True
-        Me.Lbl138.Location = New System.Drawing.Point(311, 48)
-        Me.Lbl138.Name = "Lbl138"
-        Me.Lbl138.Size = New System.Drawing.Size(18, 13)
-        Me.Lbl138.TabIndex = 9
-        Me.Lbl138.Text = "'C"
+        Me.LblParaAdjust2Ch3Unit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LblParaAdjust2Ch3Unit.AutoSize = True
+        Me.LblParaAdjust2Ch3Unit.Location = New System.Drawing.Point(311, 48)
+        Me.LblParaAdjust2Ch3Unit.Name = "LblParaAdjust2Ch3Unit"
+        Me.LblParaAdjust2Ch3Unit.Size = New System.Drawing.Size(18, 13)
+        Me.LblParaAdjust2Ch3Unit.TabIndex = 9
+        Me.LblParaAdjust2Ch3Unit.Text = "'C"
         '
-        'Lbl137
+        'LblParaAdjust1Ch3Unit
         '
-        Me.Lbl137.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Lbl137.AutoSize = True
-        Me.Lbl137.Location = New System.Drawing.Point(311, 20)
-        Me.Lbl137.Name = "Lbl137"
-        Me.Lbl137.Size = New System.Drawing.Size(18, 13)
-        Me.Lbl137.TabIndex = 8
-        Me.Lbl137.Text = "'C"
+        Me.LblParaAdjust1Ch3Unit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LblParaAdjust1Ch3Unit.AutoSize = True
+        Me.LblParaAdjust1Ch3Unit.Location = New System.Drawing.Point(311, 20)
+        Me.LblParaAdjust1Ch3Unit.Name = "LblParaAdjust1Ch3Unit"
+        Me.LblParaAdjust1Ch3Unit.Size = New System.Drawing.Size(18, 13)
+        Me.LblParaAdjust1Ch3Unit.TabIndex = 8
+        Me.LblParaAdjust1Ch3Unit.Text = "'C"
         '
         'TxtParaAdjust2Ch3
         '
@@ -570,8 +570,8 @@ Partial Class frmMaster
         '
         'GrpParaAdjustCh2
         '
-        Me.GrpParaAdjustCh2.Controls.Add(Me.Lbl136)
-        Me.GrpParaAdjustCh2.Controls.Add(Me.Lbl135)
+        Me.GrpParaAdjustCh2.Controls.Add(Me.LblParaAdjust2Ch2Unit)
+        Me.GrpParaAdjustCh2.Controls.Add(Me.LblParaAdjust1Ch2Unit)
         Me.GrpParaAdjustCh2.Controls.Add(Me.TxtParaAdjust2Ch2)
         Me.GrpParaAdjustCh2.Controls.Add(Me.LblParaAdjust2Ch2)
         Me.GrpParaAdjustCh2.Controls.Add(Me.TxtParaAdjust1Ch2)
@@ -583,25 +583,25 @@ Partial Class frmMaster
         Me.GrpParaAdjustCh2.TabStop = False
         Me.GrpParaAdjustCh2.Text = "Sensor correction Ch2"
         '
-        'Lbl136
+        'LblParaAdjust2Ch2Unit
         '
-        Me.Lbl136.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Lbl136.AutoSize = True
-        Me.Lbl136.Location = New System.Drawing.Point(311, 48)
-        Me.Lbl136.Name = "Lbl136"
-        Me.Lbl136.Size = New System.Drawing.Size(18, 13)
-        Me.Lbl136.TabIndex = 9
-        Me.Lbl136.Text = "'C"
+        Me.LblParaAdjust2Ch2Unit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LblParaAdjust2Ch2Unit.AutoSize = True
+        Me.LblParaAdjust2Ch2Unit.Location = New System.Drawing.Point(311, 48)
+        Me.LblParaAdjust2Ch2Unit.Name = "LblParaAdjust2Ch2Unit"
+        Me.LblParaAdjust2Ch2Unit.Size = New System.Drawing.Size(18, 13)
+        Me.LblParaAdjust2Ch2Unit.TabIndex = 9
+        Me.LblParaAdjust2Ch2Unit.Text = "'C"
         '
-        'Lbl135
+        'LblParaAdjust1Ch2Unit
         '
-        Me.Lbl135.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Lbl135.AutoSize = True
-        Me.Lbl135.Location = New System.Drawing.Point(311, 20)
-        Me.Lbl135.Name = "Lbl135"
-        Me.Lbl135.Size = New System.Drawing.Size(18, 13)
-        Me.Lbl135.TabIndex = 8
-        Me.Lbl135.Text = "'C"
+        Me.LblParaAdjust1Ch2Unit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LblParaAdjust1Ch2Unit.AutoSize = True
+        Me.LblParaAdjust1Ch2Unit.Location = New System.Drawing.Point(311, 20)
+        Me.LblParaAdjust1Ch2Unit.Name = "LblParaAdjust1Ch2Unit"
+        Me.LblParaAdjust1Ch2Unit.Size = New System.Drawing.Size(18, 13)
+        Me.LblParaAdjust1Ch2Unit.TabIndex = 8
+        Me.LblParaAdjust1Ch2Unit.Text = "'C"
         '
         'TxtParaAdjust2Ch2
         '
@@ -659,7 +659,7 @@ Partial Class frmMaster
         Me.GrpParaFileSetting.Controls.Add(Me.LblParaFilePath)
         Me.GrpParaFileSetting.Controls.Add(Me.BtnParaDir)
         Me.GrpParaFileSetting.Controls.Add(Me.TxtParaFilePath)
-        Me.GrpParaFileSetting.Controls.Add(Me.Lbl151)
+        Me.GrpParaFileSetting.Controls.Add(Me.LblParaFileInfo)
         Me.GrpParaFileSetting.Location = New System.Drawing.Point(7, 271)
         Me.GrpParaFileSetting.Name = "GrpParaFileSetting"
         Me.GrpParaFileSetting.Size = New System.Drawing.Size(846, 116)
@@ -725,15 +725,15 @@ Partial Class frmMaster
         Me.TxtParaFilePath.TabIndex = 5
         Me.TxtParaFilePath.Text = "C:\"
         '
-        'Lbl151
+        'LblParaFileInfo
         '
-        Me.Lbl151.AutoSize = True
-        Me.Lbl151.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Lbl151.Location = New System.Drawing.Point(8, 26)
-        Me.Lbl151.Name = "Lbl151"
-        Me.Lbl151.Size = New System.Drawing.Size(314, 39)
-        Me.Lbl151.TabIndex = 1
-        Me.Lbl151.Text = "The measured / computed data for each measurement will" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "be s" & _
+        Me.LblParaFileInfo.AutoSize = True
+        Me.LblParaFileInfo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblParaFileInfo.Location = New System.Drawing.Point(8, 26)
+        Me.LblParaFileInfo.Name = "LblParaFileInfo"
+        Me.LblParaFileInfo.Size = New System.Drawing.Size(314, 39)
+        Me.LblParaFileInfo.TabIndex = 1
+        Me.LblParaFileInfo.Text = "The measured / computed data for each measurement will" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "be s" & _
             "aved in the log file. For example, this File can view with Excel" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "an" & _
             "d print."
         '
@@ -914,8 +914,8 @@ Partial Class frmMaster
         '
         'GrpParaAdjust
         '
-        Me.GrpParaAdjust.Controls.Add(Me.Lbl134)
-        Me.GrpParaAdjust.Controls.Add(Me.Lbl133)
+        Me.GrpParaAdjust.Controls.Add(Me.LblParaAdjust2Unit)
+        Me.GrpParaAdjust.Controls.Add(Me.LblParaAdjust1Unit)
         Me.GrpParaAdjust.Controls.Add(Me.TxtParaAdjust2)
         Me.GrpParaAdjust.Controls.Add(Me.LblParaAdjust2)
         Me.GrpParaAdjust.Controls.Add(Me.TxtParaAdjust1)
@@ -927,12 +927,12 @@ Partial Class frmMaster
         Me.GrpParaAdjust.TabStop = False
         Me.GrpParaAdjust.Text = "Sensor correction Ch1"
         '
-        'Lbl134
+        'LblParaAdjust2Unit
         '
-        Me.Lbl134.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Lbl134.AutoSize = True
-        Me.Lbl134.Location = New System.Drawing.Point(311, 48)
-        Me.Lbl134.Name = "Lbl134"
+        Me.LblParaAdjust2Unit.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.LblParaAdjust2Unit.AutoSize = True
+        Me.LblParaAdjust2Unit.Location = New System.Drawing.Point(311, 48)
+        Me.LblParaAdjust2Unit.Name = "LblParaAdjust2Unit"
         InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()

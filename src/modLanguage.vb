@@ -29,7 +29,7 @@ Module modLanguage
                 frmMaster.LblParaStopp3Unit.Text = "Min."
                 frmMaster.LblParaLanguage.Text = "Language"
                 frmMaster.GrpParaFileSetting.Text = "Log File Locations"
-                frmMaster.Lbl151.Text = "The measured / computed data for each measurement will" & vbCrLf & "be saved in the log file. For example, this File can view with Excel" & vbCrLf & "and print."
+                frmMaster.LblParaFileInfo.Text = "The measured / computed data for each measurement will" & vbCrLf & "be saved in the log file. For example, this File can view with Excel" & vbCrLf & "and print."
                 frmMaster.LblParaFilePath.Text = "Measurement data directory:"
                 frmMaster.LblParaFileNr.Text = "Ongoing test number"
                 frmMaster.TabPage2.Text = "Overview Channel 1 - 3"
@@ -58,8 +58,8 @@ Module modLanguage
                 frmMaster.LblParaAdjust2.Text = "Sensor Korrektur 2 - Probe IST:"
                 ' Chr(176) is the degree sign under the Windows Western code page, so the label
                 ' reads "°C".
-                frmMaster.Lbl133.Text = Chr(176) & "C"
-                frmMaster.Lbl134.Text = Chr(176) & "C"
+                frmMaster.LblParaAdjust1Unit.Text = Chr(176) & "C"
+                frmMaster.LblParaAdjust2Unit.Text = Chr(176) & "C"
                 frmMaster.GrpParaSettingMeasure.Text = "Einstellung"
                 ' Each line-break pair splits this long explanation over several label lines.
                 frmMaster.LblParaStopp1.Text = "Der Messvorgang wird bei sinkenderTemperatur automatisch beendet. hier kann" & vbCrLf & "die Differenz- Temperatur von Tmax bis zum Stopp eingegeben werden, z.B. 5" & Chr(176) & "C"
@@ -74,7 +74,7 @@ Module modLanguage
                 frmMaster.ComboParaLanguage.Items.Add("English / Englisch")
                 frmMaster.ComboParaLanguage.Items.Add("Deutsch / German")
                 frmMaster.GrpParaFileSetting.Text = "Dateiablage"
-                frmMaster.Lbl151.Text = "Die gemessenen / berechneten Daten werden für jede Messung in" & vbCrLf & "der Protokolldatei gespeichert. Diese kann z.B. mit Excel eingesehen" & vbCrLf & "und gedruckt werden. Der Dateiname für diese Protokolldatei muss" & vbCrLf & "hier angegeben werden."
+                frmMaster.LblParaFileInfo.Text = "Die gemessenen / berechneten Daten werden für jede Messung in" & vbCrLf & "der Protokolldatei gespeichert. Diese kann z.B. mit Excel eingesehen" & vbCrLf & "und gedruckt werden. Der Dateiname für diese Protokolldatei muss" & vbCrLf & "hier angegeben werden."
                 frmMaster.LblParaFilePath.Text = "Messdaten-Ordner:"
                 frmMaster.LblParaFileNr.Text = "Fortlaufende Test-Nr.:"
 
