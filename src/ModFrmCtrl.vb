@@ -220,7 +220,7 @@ Module modFrmCtrl
             intMeasureStateCh1 = 0
             lngmeasureSecCh1 = 0
             lngGelTimeCh1 = 0
-            dblGelTempCh1 = 0
+            lngGelTempCh1 = 0
             dblTmaxCh1 = 0
 
         End If
@@ -269,7 +269,7 @@ Module modFrmCtrl
             intMeasureStateCh2 = 0
             lngmeasureSecCh2 = 0
             lngGelTimeCh2 = 0
-            dblGelTempCh2 = 0
+            lngGelTempCh2 = 0
             dblTmaxCh2 = 0
 
         End If
@@ -318,7 +318,7 @@ Module modFrmCtrl
             intMeasureStateCh3 = 0
             lngmeasureSecCh3 = 0
             lngGelTimeCh3 = 0
-            dblGelTempCh3 = 0
+            lngGelTempCh3 = 0
             dblTmaxCh3 = 0
 
         End If

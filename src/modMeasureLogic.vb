@@ -64,7 +64,7 @@ Module modMeasureLogic
     ''' Declared Long, so the Double product temperature is rounded to whole degrees when stored
     ''' here.
     ''' </summary>
-    Public dblGelTempCh1 As Long
+    Public lngGelTempCh1 As Long
     ''' <summary>
     ''' Last EV2 text from the device. Only "ON" and "OFF" move the state machine.
     ''' </summary>
@@ -87,7 +87,7 @@ Module modMeasureLogic
     Public dblProdTempCh2 As Double
     Public dblTmaxCh2 As Double
     Public lngGelTimeCh2 As Long
-    Public dblGelTempCh2 As Long
+    Public lngGelTempCh2 As Long
     Public strMeasureStateCh2 As String = ""
     Public strAlarmStateCh2 As String = ""
 
@@ -107,7 +107,7 @@ Module modMeasureLogic
     Public dblProdTempCh3 As Double
     Public dblTmaxCh3 As Double
     Public lngGelTimeCh3 As Long
-    Public dblGelTempCh3 As Long
+    Public lngGelTempCh3 As Long
     Public strMeasureStateCh3 As String = ""
     Public strAlarmStateCh3 As String = ""
 
@@ -811,7 +811,7 @@ Module modMeasureLogic
 
                 'Create Gel Point
                 lngGelTimeCh1 = lngmeasureSecCh1
-                dblGelTempCh1 = dblProdTempCh1
+                lngGelTempCh1 = dblProdTempCh1
 
                 ' Moving to 2 in the pass that records the gel point keeps the next OFF reading
                 ' from recording it again.
@@ -1207,7 +1207,7 @@ Module modMeasureLogic
                 'Create Gel Point
                 lngGelTimeCh2 = lngmeasureSecCh2
                 ' Declared Long, so the stored gel temperature is rounded to whole degrees.
-                dblGelTempCh2 = dblProdTempCh2
+                lngGelTempCh2 = dblProdTempCh2
 
                 intMeasureStateCh2 = 2
 
@@ -1564,7 +1564,7 @@ Module modMeasureLogic
 
                 'Create Gel Point
                 lngGelTimeCh3 = lngmeasureSecCh3
-                dblGelTempCh3 = dblProdTempCh3
+                lngGelTempCh3 = dblProdTempCh3
 
                 intMeasureStateCh3 = 2
 
@@ -1722,7 +1722,7 @@ Module modMeasureLogic
         ' hot", "Ready" or "waiting ...". It also updates heatingIstCh1 to Ch3, which measureMode
         ' writes into the log rows.
         Dim delta, deltaAbweichung As Integer
-        Dim ProdKalt, Heating As Integer
+        Dim intHeatPV, intHeatSV As Integer
 
         ' Tolerance in raw tenths: 20 means 2.0 degrees on either side of the set value.
         deltaAbweichung = 20
@@ -1733,12 +1733,12 @@ Module modMeasureLogic
             '# Get Actuall Temp of Heating ******************************************************************
             For i = 1 To 3
 
-                ' Heating holds the getSV reading and ProdKalt holds the getPV1 reading. Both are
+                ' intHeatSV holds the getSV reading and intHeatPV the getPV1 reading. Both are
                 ' shared by all three channels. Each retry loop runs at least once per channel, so
                 ' no value carries over from the previous channel.
-                Heating = getSV(1)
+                intHeatSV = getSV(1)
 
-                If Heating <> 65535 Then
+                If intHeatSV <> 65535 Then
                     Exit For
                 End If
 
@@ -1747,13 +1747,13 @@ Module modMeasureLogic
             '# Get Temp off Product *************************************************************************
             For i = 1 To 3
 
-                ProdKalt = getPV1(1)
+                intHeatPV = getPV1(1)
 
-                If ProdKalt <> 65535 Then
+                If intHeatPV <> 65535 Then
 
                     ' If all three reads fail, heatingIstCh1 keeps its previous value while the
                     ' state shows "waiting ...".
-                    heatingIstCh1 = ProdKalt
+                    heatingIstCh1 = intHeatPV
                     heatingIstCh1 = heatingIstCh1 / 10
 
                     Exit For
@@ -1763,10 +1763,10 @@ Module modMeasureLogic
             Next i
 
             '# Heating State Logic **************************************************************************
-            If Heating <> 65535 And ProdKalt <> 65535 Then
+            If intHeatSV <> 65535 And intHeatPV <> 65535 Then
 
                 ' Berechnung der Differenz, vorzeichenbehafttet
-                delta = Heating - ProdKalt
+                delta = intHeatSV - intHeatPV
 
                 ' delta in tenths: a set value of 1200 and an actual value of 1170 give 30, above
                 ' 20, so "Heat up". An actual value of 1225 gives -25, so "To hot". From -20 to 20
@@ -1815,9 +1815,9 @@ Module modMeasureLogic
             For i = 1 To 3
 
                 ' Same reads, tolerance and states as channel 1.
-                Heating = getSV(2)
+                intHeatSV = getSV(2)
 
-                If Heating <> 65535 Then
+                If intHeatSV <> 65535 Then
                     Exit For
                 End If
 
@@ -1826,11 +1826,11 @@ Module modMeasureLogic
             '# Get Temp off Product *************************************************************************
             For i = 1 To 3
 
-                ProdKalt = getPV1(2)
+                intHeatPV = getPV1(2)
 
-                If ProdKalt <> 65535 Then
+                If intHeatPV <> 65535 Then
 
-                    heatingIstCh2 = ProdKalt
+                    heatingIstCh2 = intHeatPV
                     heatingIstCh2 = heatingIstCh2 / 10
 
                     Exit For
@@ -1840,10 +1840,10 @@ Module modMeasureLogic
             Next i
 
             '# Heating State Logic **************************************************************************
-            If Heating <> 65535 And ProdKalt <> 65535 Then
+            If intHeatSV <> 65535 And intHeatPV <> 65535 Then
 
                 ' Berechnung der Differenz, vorzeichenbehafttet
-                delta = Heating - ProdKalt
+                delta = intHeatSV - intHeatPV
 
                 Select Case delta
 
@@ -1886,9 +1886,9 @@ Module modMeasureLogic
             For i = 1 To 3
 
                 ' Same reads, tolerance and states as channel 1.
-                Heating = getSV(3)
+                intHeatSV = getSV(3)
 
-                If Heating <> 65535 Then
+                If intHeatSV <> 65535 Then
                     Exit For
                 End If
 
@@ -1897,11 +1897,11 @@ Module modMeasureLogic
             '# Get Temp off Product *************************************************************************
             For i = 1 To 3
 
-                ProdKalt = getPV1(3)
+                intHeatPV = getPV1(3)
 
-                If ProdKalt <> 65535 Then
+                If intHeatPV <> 65535 Then
 
-                    heatingIstCh3 = ProdKalt
+                    heatingIstCh3 = intHeatPV
                     heatingIstCh3 = heatingIstCh3 / 10
 
                     Exit For
@@ -1911,10 +1911,10 @@ Module modMeasureLogic
             Next i
 
             '# Heating State Logic **************************************************************************
-            If Heating <> 65535 And ProdKalt <> 65535 Then
+            If intHeatSV <> 65535 And intHeatPV <> 65535 Then
 
                 ' Berechnung der Differenz, vorzeichenbehafttet
-                delta = Heating - ProdKalt
+                delta = intHeatSV - intHeatPV
 
                 Select Case delta
 
