@@ -575,7 +575,7 @@ Module modMeasureLogic
                         ' in tenths, e.g. 1205 is shown as 120.5.
                         intTempCh1 = getSV(1)
 
-                        If intTempCh1 <> 65535 Then
+                        If intTempCh1 <> VALUE_FAILED Then
                             frmMaster.TxtCh1GetHeatSV1.Text = CStr(intTempCh1 / 10)
                             frmMaster.TxtCh1oGetHeatSV1.Text = CStr(intTempCh1 / 10)
                             Exit For
@@ -1013,7 +1013,7 @@ Module modMeasureLogic
                         intTempCh2 = getSV(2)
 
                         ' Same three tries and 65535 failure value as channel 1.
-                        If intTempCh2 <> 65535 Then
+                        If intTempCh2 <> VALUE_FAILED Then
                             frmMaster.TxtCh2GetHeatSV1.Text = CStr(intTempCh2 / 10)
                             frmMaster.TxtCh2oGetHeatSV1.Text = CStr(intTempCh2 / 10)
                             Exit For
@@ -1372,7 +1372,7 @@ Module modMeasureLogic
 
                         intTempCh3 = getSV(3)
 
-                        If intTempCh3 <> 65535 Then
+                        If intTempCh3 <> VALUE_FAILED Then
                             frmMaster.TxtCh3GetHeatSV1.Text = CStr(intTempCh3 / 10)
                             frmMaster.TxtCh3oGetHeatSV1.Text = CStr(intTempCh3 / 10)
                             Exit For
@@ -1738,7 +1738,7 @@ Module modMeasureLogic
                 ' no value carries over from the previous channel.
                 intHeatSV = getSV(1)
 
-                If intHeatSV <> 65535 Then
+                If intHeatSV <> VALUE_FAILED Then
                     Exit For
                 End If
 
@@ -1749,7 +1749,7 @@ Module modMeasureLogic
 
                 intHeatPV = getPV1(1)
 
-                If intHeatPV <> 65535 Then
+                If intHeatPV <> VALUE_FAILED Then
 
                     ' If all three reads fail, heatingIstCh1 keeps its previous value while the
                     ' state shows "waiting ...".
@@ -1763,7 +1763,7 @@ Module modMeasureLogic
             Next i
 
             '# Heating State Logic **************************************************************************
-            If intHeatSV <> 65535 And intHeatPV <> 65535 Then
+            If intHeatSV <> VALUE_FAILED And intHeatPV <> VALUE_FAILED Then
 
                 ' Berechnung der Differenz, vorzeichenbehafttet
                 delta = intHeatSV - intHeatPV
@@ -1817,7 +1817,7 @@ Module modMeasureLogic
                 ' Same reads, tolerance and states as channel 1.
                 intHeatSV = getSV(2)
 
-                If intHeatSV <> 65535 Then
+                If intHeatSV <> VALUE_FAILED Then
                     Exit For
                 End If
 
@@ -1828,7 +1828,7 @@ Module modMeasureLogic
 
                 intHeatPV = getPV1(2)
 
-                If intHeatPV <> 65535 Then
+                If intHeatPV <> VALUE_FAILED Then
 
                     heatingIstCh2 = intHeatPV
                     heatingIstCh2 = heatingIstCh2 / 10
@@ -1840,7 +1840,7 @@ Module modMeasureLogic
             Next i
 
             '# Heating State Logic **************************************************************************
-            If intHeatSV <> 65535 And intHeatPV <> 65535 Then
+            If intHeatSV <> VALUE_FAILED And intHeatPV <> VALUE_FAILED Then
 
                 ' Berechnung der Differenz, vorzeichenbehafttet
                 delta = intHeatSV - intHeatPV
@@ -1888,7 +1888,7 @@ Module modMeasureLogic
                 ' Same reads, tolerance and states as channel 1.
                 intHeatSV = getSV(3)
 
-                If intHeatSV <> 65535 Then
+                If intHeatSV <> VALUE_FAILED Then
                     Exit For
                 End If
 
@@ -1899,7 +1899,7 @@ Module modMeasureLogic
 
                 intHeatPV = getPV1(3)
 
-                If intHeatPV <> 65535 Then
+                If intHeatPV <> VALUE_FAILED Then
 
                     heatingIstCh3 = intHeatPV
                     heatingIstCh3 = heatingIstCh3 / 10
@@ -1911,7 +1911,7 @@ Module modMeasureLogic
             Next i
 
             '# Heating State Logic **************************************************************************
-            If intHeatSV <> 65535 And intHeatPV <> 65535 Then
+            If intHeatSV <> VALUE_FAILED And intHeatPV <> VALUE_FAILED Then
 
                 ' Berechnung der Differenz, vorzeichenbehafttet
                 delta = intHeatSV - intHeatPV
