@@ -45,9 +45,9 @@ Module modFrmCtrl
     Sub initFormLoad(ByVal intChannel As Integer)
 
         intLanguage = 0
-        strMeasureInterval = 1
+        strMeasureInterval = "1"
 
-        strAppPath = CStr(Application.StartupPath & "\ValdeNia.ini")
+        strAppPath = Application.StartupPath & "\ValdeNia.ini"
         clsAppIni.Pfad = strAppPath
 
         If File.Exists(strAppPath) Then
@@ -162,8 +162,8 @@ Module modFrmCtrl
         End If
 
         ' Runs in both branches. Without an INI, the interval stays at "1" and the language at 0.
-        frmMaster.TxtParaInterval.Text = CStr(strMeasureInterval)
-        frmMaster.ComboParaLanguage.SelectedIndex = CInt(intLanguage)
+        frmMaster.TxtParaInterval.Text = strMeasureInterval
+        frmMaster.ComboParaLanguage.SelectedIndex = intLanguage
 
         measuringFieldsLogic(intChannel)
 
@@ -190,7 +190,7 @@ Module modFrmCtrl
             frmMaster.TxtCh1Tmax.Text = "waiting ..."
             frmMaster.TxtCh1tTmax.Text = "waiting ..."
             frmMaster.TxtCh1LogFile.Text = "waiting ..."
-            frmMaster.TxtCh1TestDate.Text = CStr(DateTime.Now.ToShortDateString)
+            frmMaster.TxtCh1TestDate.Text = DateTime.Now.ToShortDateString
 
             frmMaster.TxtCh1oStateHeat.Text = "waiting ..."
             frmMaster.TxtCh1oStateHeat.BackColor = SystemColors.Control
@@ -205,7 +205,7 @@ Module modFrmCtrl
             frmMaster.TxtCh1oTmax.Text = "waiting ..."
             frmMaster.TxtCh1otTmax.Text = "waiting ..."
             frmMaster.TxtCh1oLogFile.Text = "waiting ..."
-            frmMaster.TxtCh1oTestDate.Text = CStr(DateTime.Now.ToShortDateString)
+            frmMaster.TxtCh1oTestDate.Text = DateTime.Now.ToShortDateString
 
             ' These four fields are kept when bolCh1 is True.
             If bolCh1 = False Then
@@ -215,8 +215,8 @@ Module modFrmCtrl
                 frmMaster.TxtCh1oGetHeatSV1.Text = "waiting ..."
             End If
 
-            bolIsStartedCh1 = 0
-            bolAbbrechenCh1 = 0
+            bolIsStartedCh1 = False
+            bolAbbrechenCh1 = False
             intMeasureStateCh1 = 0
             lngmeasureSecCh1 = 0
             lngGelTimeCh1 = 0
@@ -240,7 +240,7 @@ Module modFrmCtrl
             frmMaster.TxtCh2Tmax.Text = "waiting ..."
             frmMaster.TxtCh2tTmax.Text = "waiting ..."
             frmMaster.TxtCh2LogFile.Text = "waiting ..."
-            frmMaster.TxtCh2TestDate.Text = CStr(DateTime.Now.ToShortDateString)
+            frmMaster.TxtCh2TestDate.Text = DateTime.Now.ToShortDateString
 
             frmMaster.TxtCh2oStateHeat.Text = "waiting ..."
             frmMaster.TxtCh2oStateHeat.BackColor = SystemColors.Control
@@ -255,7 +255,7 @@ Module modFrmCtrl
             frmMaster.TxtCh2oTmax.Text = "waiting ..."
             frmMaster.TxtCh2otTmax.Text = "waiting ..."
             frmMaster.TxtCh2oLogFile.Text = "waiting ..."
-            frmMaster.TxtCh2oTestDate.Text = CStr(DateTime.Now.ToShortDateString)
+            frmMaster.TxtCh2oTestDate.Text = DateTime.Now.ToShortDateString
 
             If bolCh2 = False Then
                 frmMaster.TxtCh2ProdTemp.Text = "waiting ..."
@@ -264,8 +264,8 @@ Module modFrmCtrl
                 frmMaster.TxtCh2oGetHeatSV1.Text = "waiting ..."
             End If
 
-            bolIsStartedCh2 = 0
-            bolAbbrechenCh2 = 0
+            bolIsStartedCh2 = False
+            bolAbbrechenCh2 = False
             intMeasureStateCh2 = 0
             lngmeasureSecCh2 = 0
             lngGelTimeCh2 = 0
@@ -289,7 +289,7 @@ Module modFrmCtrl
             frmMaster.TxtCh3Tmax.Text = "waiting ..."
             frmMaster.TxtCh3tTmax.Text = "waiting ..."
             frmMaster.TxtCh3LogFile.Text = "waiting ..."
-            frmMaster.TxtCh3TestDate.Text = CStr(DateTime.Now.ToShortDateString)
+            frmMaster.TxtCh3TestDate.Text = DateTime.Now.ToShortDateString
 
             frmMaster.TxtCh3oStateHeat.Text = "waiting ..."
             frmMaster.TxtCh3oStateHeat.BackColor = SystemColors.Control
@@ -304,7 +304,7 @@ Module modFrmCtrl
             frmMaster.TxtCh3oTmax.Text = "waiting ..."
             frmMaster.TxtCh3otTmax.Text = "waiting ..."
             frmMaster.TxtCh3oLogFile.Text = "waiting ..."
-            frmMaster.TxtCh3oTestDate.Text = CStr(DateTime.Now.ToShortDateString)
+            frmMaster.TxtCh3oTestDate.Text = DateTime.Now.ToShortDateString
 
             If bolCh3 = False Then
                 frmMaster.TxtCh3ProdTemp.Text = "waiting ..."
@@ -313,8 +313,8 @@ Module modFrmCtrl
                 frmMaster.TxtCh3oGetHeatSV1.Text = "waiting ..."
             End If
 
-            bolIsStartedCh3 = 0
-            bolAbbrechenCh3 = 0
+            bolIsStartedCh3 = False
+            bolAbbrechenCh3 = False
             intMeasureStateCh3 = 0
             lngmeasureSecCh3 = 0
             lngGelTimeCh3 = 0
@@ -347,7 +347,7 @@ Module modFrmCtrl
         chartName.Series(0).Points.AddXY(0, 0)
 
         ' Only the first log series is visible until logFilesToGraph enables the series it fills.
-        If chartName.Name.ToString = "ChartLog" Then
+        If chartName.Name = "ChartLog" Then
 
             frmMaster.ChartLog.Series(0).Enabled = True
             frmMaster.ChartLog.Series(1).Enabled = False
@@ -523,7 +523,6 @@ Module modFrmCtrl
     Sub logFilesList()
 
         Dim chk As System.Windows.Forms.DataGridViewCheckBoxColumn
-        Dim wStream As StreamReader
         Dim chkStream As StreamReader
         Dim strFileAdd As String
         Dim strFields() As String
@@ -588,14 +587,13 @@ Module modFrmCtrl
 
                     Using chkStream
                         strFields(0) = CStr(False)
-                        strFields(13) = strFileAdd.ToString
+                        strFields(13) = strFileAdd
                         ' intRowCount serves here as the field index. Fields 1 to 12 come from the
                         ' first header lines, field 0 holds the checkbox value and field 13 holds
                         ' the file path.
                         While chkStream.Peek >= 0 And intRowCount < 13
 
-                            wStream = chkStream
-                            strFilter = wStream.ReadLine
+                            strFilter = chkStream.ReadLine
 
                             ' A "---" line ends the header block early. The remaining fields up to
                             ' 12 are filled with "- - - -" so the row still has 14 values.
@@ -623,7 +621,7 @@ Module modFrmCtrl
                     frmMaster.DataGridView1.Rows.Add(strFields)
 
                 Catch ex As Exception
-                    MsgBox(strFileAdd.ToString & ": konnte nicht geöffnet werden, bitte alle Log-Files schliessen")
+                    MsgBox(strFileAdd & ": konnte nicht geöffnet werden, bitte alle Log-Files schliessen")
                 End Try
 
             Next
@@ -665,12 +663,9 @@ Module modFrmCtrl
 
     Sub logFilesDeSelect()
 
-        Dim iRow As Integer = frmMaster.DataGridView1.Rows.Count
-        Dim intCol As Integer = 0
-
         Dim intRow As Integer
         For intRow = 0 To frmMaster.DataGridView1.RowCount - 1
-            frmMaster.DataGridView1.Rows(intRow).Cells(intCol).Value = False
+            frmMaster.DataGridView1.Rows(intRow).Cells(0).Value = False
         Next
 
     End Sub
@@ -678,7 +673,6 @@ Module modFrmCtrl
     Sub logFilesDelete()
 
         Dim intI As Integer
-        Dim strFileDel As String
         Dim intDeleteLimit As Integer = 7
         Dim intSelected As Integer = 0
         Dim intRow As Integer = frmMaster.DataGridView1.Rows.Count
@@ -695,7 +689,6 @@ Module modFrmCtrl
             If intSelected <= intDeleteLimit Then
                 For intI = 0 To intRow - 1
                     If frmMaster.DataGridView1.Rows(intI).Cells(0).Value = True Then
-                        strFileDel = frmMaster.DataGridView1.Rows(intI).Cells(13).Value
                         IO.File.Delete(frmMaster.DataGridView1.Rows(intI).Cells(13).Value)
                     End If
                 Next
@@ -716,7 +709,7 @@ Module modFrmCtrl
     Sub logFilesToGraph()
 
         Dim intI As Integer
-        Dim intY As Long
+        Dim intY As Integer
         Dim intResult As Integer
         Dim intMesureLimit As Integer = 7
         Dim intSelected As Integer = 0
@@ -724,18 +717,14 @@ Module modFrmCtrl
         ' Has eight slots, indexes 0 to 7, though at most seven are used.
         Dim strFilename(intMesureLimit) As String
         Dim strFileTime() As String
-        Dim strSplitTime() As String
-        Dim strFileValue(4) As String
+        Dim strFileValue() As String
 
         Dim chkStream As StreamReader
-        Dim wStream As StreamReader
 
         Dim strFileAdd As String
         Dim strFilter As String
         Dim lngValueTime As Long
 
-        ReDim strSplitTime(3)
-        Dim except As Exception
 
         For intI = 0 To intRow - 1
             If frmMaster.DataGridView1.Rows(intI).Cells(0).Value = True Then
@@ -776,13 +765,12 @@ Module modFrmCtrl
                             ' Skips the header block up to and including the "---" line.
                             While chkStream.Peek >= 0
 
-                                wStream = chkStream
-                                strFilter = wStream.ReadLine
+                                strFilter = chkStream.ReadLine
 
                                 If InStr(strFilter, "---") > 0 Then 'Columns-Header
                                     ' Skips one more line after the "---" marker, the column
                                     ' titles, so the next loop reads only data lines.
-                                    wStream.ReadLine()
+                                    chkStream.ReadLine()
                                     Exit While
                                 End If
 
@@ -821,7 +809,7 @@ Module modFrmCtrl
                                 ' The gel-point mark is optional. Only lines with at least four
                                 ' fields are checked for it.
                                 If strFileValue.Count >= 4 Then
-                                    If strFileValue(3).ToString = "Gel-Pt." Then
+                                    If strFileValue(3) = "Gel-Pt." Then
                                         ' A gel point adds two extra points at the same time, 2 °C
                                         ' below and at the reading. This draws a short vertical
                                         ' tick, and the label goes on the upper point, the last
@@ -831,7 +819,7 @@ Module modFrmCtrl
 
                                         intY = frmMaster.ChartLog.Series(intResult).Points.Count
 
-                                        frmMaster.ChartLog.Series(intResult).Points(CInt(intY - 1)).Label = strFileValue(0) & " / " & strFileValue(1) & " °C"
+                                        frmMaster.ChartLog.Series(intResult).Points(intY - 1).Label = strFileValue(0) & " / " & strFileValue(1) & " °C"
                                     End If
                                 End If
 
@@ -845,7 +833,7 @@ Module modFrmCtrl
                         ' open does not use up a series.
                         intResult = intResult + 1
 
-                    Catch except
+                    Catch ex As Exception
 
                         ' A file that fails part way leaves no points for the next file's series.
                         frmMaster.ChartLog.Series(intResult).Points.Clear()
