@@ -74,18 +74,11 @@ Partial Public Class frmMaster
     Friend WithEvents TxtCh3oTestDate As System.Windows.Forms.TextBox
     Friend WithEvents TxtCh3oTestStart As System.Windows.Forms.TextBox
     Friend WithEvents LblCh3oTestStart As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Stop buttons exist only for channels 1 to 3, and none is declared for the o-suffixed panels.
-    ''' </summary>
     Friend WithEvents BtnCh1StopTest As System.Windows.Forms.Button
     Friend WithEvents BtnCh2StopTest As System.Windows.Forms.Button
     Friend WithEvents BtnCh3StopTest As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 
-    ''' <summary>
-    ''' This is a plain public field, not a control. It starts as False, the designer never sets it,
-    ''' and any code holding the form can change it.
-    ''' </summary>
     Public boolCheckPath As Boolean
 
 End Class
