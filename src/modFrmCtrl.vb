@@ -11,7 +11,7 @@ Imports System.Windows.Forms.DataVisualization.Charting
 
 Module modFrmCtrl
 
-    Public strAppPath As String
+    Public strIniPath As String
     Public bolHideTab As Boolean = True
     Public intCountChannel As Integer = 1
     Public intLanguage As Integer = 0
@@ -47,10 +47,10 @@ Module modFrmCtrl
         intLanguage = 0
         strMeasureInterval = "1"
 
-        strAppPath = Application.StartupPath & "\ValdeNia.ini"
-        clsAppIni.Pfad = strAppPath
+        strIniPath = Application.StartupPath & "\ValdeNia.ini"
+        clsAppIni.Pfad = strIniPath
 
-        If File.Exists(strAppPath) Then
+        If File.Exists(strIniPath) Then
 
             'tracing INI values
             If Trim$(clsAppIni.WertLesen("General", "Channel", "", 1024)) = "3" Then
